@@ -221,13 +221,13 @@ Public Class fclsATH
         Indicator = InFile.Read()
 
         While Indicator <> -1
-            ' "| " starts each field. The second Read takes the field's first character, which is
-            ' then appended below.
-            If ChrW(Indicator) = "|" Then
+            ' "| " starts each field. The second Read takes the character after it, which is
+            ' appended below, or is the "|" of the next field when this one is blank.
+            While ChrW(Indicator) = "|"
                 Indicator = InFile.Read()
                 Indicator = InFile.Read()
                 Workvar = Workvar + 1
-            End If
+            End While
 
             ' "~" ends the names section.
             If ChrW(Indicator) = "~" Or Workvar > 10 Then

@@ -103,6 +103,18 @@ Public Class FormsTests
     End Sub
 
     <Fact>
+    Public Sub BlankNamesReadBackInTheirOwnSlots()
+        Save({"Ann", "Bob"}, {"900", "800"})
+        Using ath = Loaded()
+            ShowOffering(ath, 950S, Nothing)
+        End Using
+        Using again = Loaded()
+            Assert.Equal({"", "Ann", "Bob", "", "", "", "", "", "", ""}, Column(again, "athName"))
+            Assert.Equal({"950", "900", "800", "0", "0", "0", "0", "0", "0", "0"}, Column(again, "athScore"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub HelpShowsItsTabsAndTexts()
         Using help As New fclsHelp
             help.Show()
