@@ -8,8 +8,6 @@ Public Class FormsTests
 
     Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     Private ReadOnly athFile As String = CStr(GetType(fclsATH).GetField("sourceDir", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)) & "ATH.txt"
-    Private ReadOnly tenNames As String() = {"P1", "P2", "P3", "P4", "P5", "P6", "P7", "P8", "P9", "P10"}
-    Private ReadOnly tenScores As String() = {"1000", "900", "800", "700", "600", "500", "400", "300", "200", "100"}
 
     Public Sub New()
         Directory.CreateDirectory(folder)
@@ -83,8 +81,9 @@ Public Class FormsTests
     <InlineData(750S, 4)>
     <InlineData(900S, 3)>
     Public Sub NewScoreGoesInAtItsRankAndIsSaved(ByVal score As Short, ByVal rank As Integer)
-        Save(tenNames, tenScores)
-        Dim names = tenNames.ToList(), scores = tenScores.ToList()
+        Dim names As New List(Of String) From {"P1", "P2", "P3", "P4", "P5", "P6", "P7", "P8", "P9", "P10"}
+        Dim scores As New List(Of String) From {"1000", "900", "800", "700", "600", "500", "400", "300", "200", "100"}
+        Save(names.ToArray(), scores.ToArray())
         names.Insert(rank - 1, "A name longer than t")
         scores.Insert(rank - 1, score.ToString())
 
