@@ -19,8 +19,8 @@ Public Class fclsATH
     Public NewMember As Boolean = False
 
     ''' <summary>
-    ''' Asks for a name and cuts it to 20 characters. Cancel gives an empty string, so the entry can
-    ''' be blank.
+    ''' Asks for a name, drops the "|" and "~" that mark the saved file's fields, and cuts it to 20
+    ''' characters. Cancel gives an empty string, so the entry can be blank.
     ''' </summary>
     Private Function getName()
         Dim Message As String
@@ -37,6 +37,7 @@ Public Class fclsATH
 
         ' Display message, title, and default value.
         myValue = InputBox(Message, Title, DefaultValue)
+        myValue = myValue.Replace("|", "").Replace("~", "")
 
         If myValue.Length > 20 Then
             Return (myValue.Substring(0, 20))
