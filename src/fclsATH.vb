@@ -380,7 +380,6 @@ Public Class fclsATH
     ''' splits on them wherever they appear.
     ''' </summary>
     Private Sub saveATH()
-        Dim Workvar As Int32 = 0
         Dim OutStream As IO.StreamWriter
         Dim MyFile As IO.FileStream
 
