@@ -207,7 +207,7 @@ Public Class fclsATH
     ''' </summary>
     Private Sub getATHnames()
         Dim Indicator As Int32
-        Dim Workvar As Short = 0
+        Dim Slot As Short = 0
         Dim InFile As StreamReader
 
         InFile = File.OpenText(sourceDir & "ATH.txt")
@@ -227,18 +227,18 @@ Public Class fclsATH
             While ChrW(Indicator) = "|"
                 Indicator = InFile.Read()
                 Indicator = InFile.Read()
-                Workvar = Workvar + 1
+                Slot = Slot + 1
             End While
 
             ' "~" ends the names section.
-            If ChrW(Indicator) = "~" Or Workvar > 10 Then
+            If ChrW(Indicator) = "~" Or Slot > 10 Then
                 InFile.Close()
                 Exit Sub
             End If
 
             If Indicator <> -1 Then
 
-                athName(Workvar) = athName(Workvar) & ChrW(Indicator)
+                athName(Slot) = athName(Slot) & ChrW(Indicator)
 
                 Indicator = InFile.Read()
             End If
@@ -252,7 +252,7 @@ Public Class fclsATH
     ''' </summary>
     Private Sub getATHscores()
         Dim Indicator As Int32
-        Dim Workvar As Short = 0
+        Dim Slot As Short = 0
         Dim InFile As StreamReader
 
         InFile = File.OpenText(sourceDir & "ATH.txt")
@@ -266,9 +266,9 @@ Public Class fclsATH
             If Indicator = -1 Then
                 'If the file ends at the end of the names stuff, the ATH scores are set to 0 and the matadata is screwed!
                 InFile.Close()
-                While Workvar < 11
-                    athScore(Workvar) = 0
-                    Workvar = Workvar + 1
+                While Slot < 11
+                    athScore(Slot) = 0
+                    Slot = Slot + 1
                 End While
                 Exit Sub
             End If
@@ -280,27 +280,27 @@ Public Class fclsATH
             If ChrW(Indicator) = "|" Then
                 Indicator = InFile.Read()
                 Indicator = InFile.Read()
-                Workvar = Workvar + 1
+                Slot = Slot + 1
             End If
 
-            If Workvar > 10 Then
+            If Slot > 10 Then
                 InFile.Close()
                 Exit Sub
             End If
 
             If Indicator <> -1 Then
-                athScore(Workvar) = athScore(Workvar) & ChrW(Indicator)
+                athScore(Slot) = athScore(Slot) & ChrW(Indicator)
                 Indicator = InFile.Read()
             End If
         End While
 
-        ' After the last field Workvar is the last slot filled. The slots after it are padded with
+        ' After the last field, Slot is the last one filled. The slots after it are padded with
         ' "0", and nothing is padded when all ten were read.
-        Workvar = Workvar + 1
+        Slot = Slot + 1
 
-        While Workvar < 11
-            athScore(Workvar) = 0
-            Workvar = Workvar + 1
+        While Slot < 11
+            athScore(Slot) = 0
+            Slot = Slot + 1
         End While
         InFile.Close()
     End Sub
@@ -342,13 +342,13 @@ Public Class fclsATH
     ''' </summary>
     Public Sub LoadATH()
 
-        Dim Workvar As Short = 1
+        Dim Slot As Short = 1
 
         If Not File.Exists(sourceDir & "ATH.txt") Then
 
-            While Workvar < 11
-                athScore(Workvar) = 0
-                Workvar = Workvar + 1
+            While Slot < 11
+                athScore(Slot) = 0
+                Slot = Slot + 1
             End While
             Exit Sub
         End If
@@ -359,9 +359,9 @@ Public Class fclsATH
         ' A zero-length file would give the readers nothing, so it is treated like a missing file.
         If InFile.Peek() = -1 Then
             InFile.Close()
-            While Workvar < 11
-                athScore(Workvar) = 0
-                Workvar = Workvar + 1
+            While Slot < 11
+                athScore(Slot) = 0
+                Slot = Slot + 1
             End While
 
             Exit Sub
